@@ -1,0 +1,78 @@
+Imports System.IO
+Imports System.Runtime.InteropServices
+Imports System.Reflection
+Module modMain
+
+	Public Enum SoundFlags
+		SndSync = &H0
+		'play synchronously (default)
+		SndAsync = &H1
+		'play asynchronously
+		SndNoDefault = &H2
+		'don't play default sound
+		SndMemory = &H4               'lpszSoundName points to a memory file
+		SndLoop = &H8                 'loop the sound until next sndPlaySound
+		SndNoStop = &H10              'don't stop any currently playing sound
+		SndNoWait = &H2000            'don't wait if the driver is busy
+		SndAlias = &H10000
+		'name is a WIN.INI [sounds] entry
+		SndAliasId = &H110000
+		'name is a WIN.INI [sounds] entry identifier
+		SndFilename = &H20000
+		'name is a file name
+		SndResource = &H40004
+		'name is a resource name or atom
+		SndPurge = &H40
+		'purge non-static events for task
+		SndApplication = &H80
+		'look for application specific association
+	End Enum
+
+	Structure GameStructure
+		Friend CurrentBlindLevel As Integer
+		Friend BlindInterval As Integer
+		Friend GameStart As DateTime
+		Friend RunningTime As TimeSpan
+		Friend BlindsRunning As TimeSpan
+		Friend Running As Boolean
+		Friend PrizePool As Integer
+	End Structure
+
+	Friend Game As GameStructure
+
+	Friend YN As Boolean
+
+	Declare Function WCE_PlaySound Lib "CoreDll.dll" Alias "PlaySound" ( _
+	   ByVal szSound As String, _
+	   ByVal hMod As IntPtr, _
+	   ByVal flags As Integer) As Integer
+
+	Declare Function WCE_PlaySoundBytes Lib "CoreDll.dll" Alias "PlaySound" ( _
+   ByVal szSound As Byte(), _
+   ByVal hMod As IntPtr, _
+   ByVal flags As Integer) As Integer
+
+	Friend Function TimeSpanToStringMS(ByVal TS As TimeSpan) As String
+		' "mm:ss" drops hours and days, so 1h05m30s shows "05:30". A negative span has negative
+		' parts, which the DateTime constructor rejects with an exception.
+		Dim blnd As New System.DateTime(1I, 1I, 1I, TS.Hours, TS.Minutes, TS.Seconds)
+		TimeSpanToStringMS = blnd.ToString("mm:ss")
+	End Function
+
+	Public Sub PlayWav(ByVal fileName As String)
+
+		' Sound files are looked up in the folder holding the program's first module.
+		fileName = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetModules()(0).FullyQualifiedName) & "\" & fileName
+		' Async returns at once while the sound plays; the result is ignored.
+		WCE_PlaySound(fileName, IntPtr.Zero, Fix(SoundFlags.SndFilename Or SoundFlags.SndAsync))
+	End Sub
+
+	Public Function Confirmed() As Boolean
+		Dim F As New frmConfirm
+		F.ShowDialog()
+		' Returns the shared YN as it stands after the dialog closes; if the dialog leaves it
+		' unchanged, the earlier value is returned.
+		Confirmed = YN
+	End Function
+
+End Module
