@@ -22,8 +22,10 @@ Public Class frmAbout
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' Stopped first so no further tick fires on a disposed form.
+        ' Stopped first so no further tick fires on a disposed form. Closed before Dispose so that
+        ' ShowDialog returns under Mono too.
         Me.Timer1.Enabled = False
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -22,4 +22,12 @@ Partial Public Class frmGameStart
         Me.Close()
     End Sub
 
+    Private Sub menuStartGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Game.CurrentBlindLevel = CInt(Val(Me.cbStartingBlinds.Text))
+        Game.BlindInterval = CInt(Val(Me.cbBlindInterval.Text))
+        Game.GameStart = Now
+        Game.Running = True
+        Me.Close()
+    End Sub
+
 End Class

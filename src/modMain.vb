@@ -53,10 +53,8 @@ Module modMain
    ByVal flags As Integer) As Integer
 
 	Friend Function TimeSpanToStringMS(ByVal TS As TimeSpan) As String
-		' "mm:ss" drops hours and days, so 1h05m30s shows "05:30". A negative span has negative
-		' parts, which the DateTime constructor rejects with an exception.
-		Dim blnd As New System.DateTime(1I, 1I, 1I, TS.Hours, TS.Minutes, TS.Seconds)
-		TimeSpanToStringMS = blnd.ToString("mm:ss")
+		' Minutes count in full, hours and days included, so 1h05m30s shows "65:30".
+		TimeSpanToStringMS = Fix(TS.TotalMinutes).ToString("00") & ":" & TS.Seconds.ToString("00")
 	End Function
 
 	Public Sub PlayWav(ByVal fileName As String)
@@ -69,9 +67,9 @@ Module modMain
 
 	Public Function Confirmed() As Boolean
 		Dim F As New frmConfirm
+		' A dialog closed without Yes or No leaves YN False, so it counts as No.
+		YN = False
 		F.ShowDialog()
-		' Returns the shared YN as it stands after the dialog closes; if the dialog leaves it
-		' unchanged, the earlier value is returned.
 		Confirmed = YN
 	End Function
 
