@@ -1,8 +1,9 @@
 Partial Public Class frmBlindsUp
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
+    'Form overrides dispose to stop and release its timer.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then Me.Timer1.Dispose()
         MyBase.Dispose(disposing)
     End Sub
 

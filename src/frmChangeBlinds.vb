@@ -20,8 +20,10 @@ Public Class frmChangeBlinds
     End Sub
 
     Private Sub menuOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuOK.Click
-        ' Val reads only leading digits, so "30x" gives 30 and blank text gives 0. CInt rounds
-        ' halves to even, so 12.5 becomes 12.
+        ' Val reads only leading digits, so "30x" gives 30. CInt rounds halves to even, so 12.5
+        ' becomes 12. Blank text, a blind below 1, or one whose big blind would not fit an Integer
+        ' is refused and the form stays open.
+        If Val(Me.txtSB.Text) < 1 Or Val(Me.txtSB.Text) > Integer.MaxValue \ 2 Then Exit Sub
         Game.CurrentBlindLevel = CInt(Val(Me.txtSB.Text))
         Me.Close()
     End Sub

@@ -23,6 +23,9 @@ Partial Public Class frmGameStart
     End Sub
 
     Private Sub menuStartGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' A blind or interval below 1, or too large for an Integer (the big blind included), is
+        ' refused and the form stays open.
+        If Val(Me.cbStartingBlinds.Text) < 1 Or Val(Me.cbStartingBlinds.Text) > Integer.MaxValue \ 2 Or Val(Me.cbBlindInterval.Text) < 1 Or Val(Me.cbBlindInterval.Text) > Integer.MaxValue Then Exit Sub
         Game.CurrentBlindLevel = CInt(Val(Me.cbStartingBlinds.Text))
         Game.BlindInterval = CInt(Val(Me.cbBlindInterval.Text))
         Game.GameStart = Now

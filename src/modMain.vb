@@ -70,6 +70,7 @@ Module modMain
 		' A dialog closed without Yes or No leaves YN False, so it counts as No.
 		YN = False
 		F.ShowDialog()
+		F.Dispose()
 		Confirmed = YN
 	End Function
 

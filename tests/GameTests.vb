@@ -25,7 +25,12 @@ Public Class GameTests
     <Fact>
     Public Sub StartKeyStartsTheChosenGame()
         Dim F As New frmMain
-        WhenOpen(Of frmGameStart)(Sub(G) G.menuCancel.PerformClick())
+        ' A blank interval is refused, so only Cancel closes the form.
+        WhenOpen(Of frmGameStart)(Sub(G)
+                                      G.cbBlindInterval.Text = ""
+                                      G.menuStartGame.PerformClick()
+                                      G.menuCancel.PerformClick()
+                                  End Sub)
         F.menuStartStop.PerformClick()
         Assert.False(Game.Running)
 
@@ -53,10 +58,19 @@ Public Class GameTests
         Dim Shown As frmBlindsUp = Application.OpenForms.OfType(Of frmBlindsUp)().FirstOrDefault()
         Assert.NotNull(Shown)
         Shown.Close()
+        Assert.False(Shown.Timer1.Enabled)
         Assert.Equal(10, Game.CurrentBlindLevel)
         Assert.Equal(TimeSpan.Zero, Game.BlindsRunning)
         Assert.Equal("10 / 20", F.lblBlinds.Text)
         Assert.Equal("15:00", F.lblTimeLeft.Text)
+
+        ' A small blind that cannot double without the big blind passing the Integer range stays.
+        Game.CurrentBlindLevel = Integer.MaxValue \ 2
+        Game.GameStart = Now.AddMinutes(-16)
+        F = New frmMain
+        Tick(F)
+        Application.OpenForms.OfType(Of frmBlindsUp)().First().Close()
+        Assert.Equal(Integer.MaxValue \ 2, Game.CurrentBlindLevel)
     End Sub
 
     <Fact>
@@ -78,6 +92,15 @@ Public Class GameTests
         Dim F As New frmMain
         WhenOpen(Of frmChangeBlinds)(Sub(C)
                                          C.txtSB.Text = "30x"
+                                         C.menuCancel.PerformClick()
+                                     End Sub)
+        F.menuChangeBlinds.PerformClick()
+        Assert.Equal(10, Game.CurrentBlindLevel)
+
+        ' A blind too large for an Integer is refused, so only Cancel closes the form.
+        WhenOpen(Of frmChangeBlinds)(Sub(C)
+                                         C.txtSB.Text = "99999999999"
+                                         C.menuOK.PerformClick()
                                          C.menuCancel.PerformClick()
                                      End Sub)
         F.menuChangeBlinds.PerformClick()
@@ -106,8 +129,13 @@ Public Class GameTests
 
     <Fact>
     Public Sub ConfirmedReturnsTheAnswer()
-        WhenOpen(Of frmConfirm)(Sub(C) C.menuYes.PerformClick())
+        Dim Shown As frmConfirm = Nothing
+        WhenOpen(Of frmConfirm)(Sub(C)
+                                    Shown = C
+                                    C.menuYes.PerformClick()
+                                End Sub)
         Assert.True(Confirmed())
+        Assert.True(Shown.IsDisposed)
         WhenOpen(Of frmConfirm)(Sub(C) C.menuNo.PerformClick())
         Assert.False(Confirmed())
     End Sub
