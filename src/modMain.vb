@@ -60,7 +60,7 @@ Module modMain
 	Public Sub PlayWav(ByVal fileName As String)
 
 		' Sound files are looked up in the folder holding the program's first module.
-		fileName = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetModules()(0).FullyQualifiedName) & "\" & fileName
+		fileName = Path.GetDirectoryName(Assembly.GetExecutingAssembly().GetModules()(0).FullyQualifiedName) & "\" & fileName
 		' Async returns at once while the sound plays; the result is ignored.
 		WCE_PlaySound(fileName, IntPtr.Zero, SoundFlags.SndFilename Or SoundFlags.SndAsync)
 	End Sub
